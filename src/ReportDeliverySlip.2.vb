@@ -57,12 +57,15 @@ Partial Public Class ReportDeliverySlip
     Private WithEvents ReportInfo3 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
     Private WithEvents ReportInfo4 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
 
+    Private amountVisibleValue As Boolean = True
+
     ''' <summary>
     ''' 金額項目の表示/非表示を設定する
     ''' </summary>
     Public WriteOnly Property AmountVisible As Boolean
 
         Set(value As Boolean)
+            amountVisibleValue = value
             ' TotalMemo is not in this list, so memo totals stay visible when amounts are hidden.
             Urkin.Visible = value
             Urkei.Visible = value
@@ -172,8 +175,8 @@ Partial Public Class ReportDeliverySlip
         TextBox13.Visible = visible
         TextBox14.Visible = visible
         TextBox15.Visible = visible
-        Urkin.Visible = visible
-        Urkei.Visible = visible
+        Urkin.Visible = visible AndAlso amountVisibleValue
+        Urkei.Visible = visible AndAlso amountVisibleValue
     End Sub
 
 End Class
