@@ -53,6 +53,11 @@ Partial Public Class ReportDirectOrderSlip
     ''' </summary>
     Private TenpoFaxValue As String
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     Private Sub ReportDirectOrderSlip_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
         '▼==== 帳票個別 
         If File.Exists("ReportDirectOrderSlip.bmp") Then

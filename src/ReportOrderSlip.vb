@@ -18,6 +18,11 @@ Partial Public Class ReportOrderSlip
     Private WithEvents Picture2 As GrapeCity.ActiveReports.SectionReportModel.Picture
     Private WithEvents Picture1 As GrapeCity.ActiveReports.SectionReportModel.Picture
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     Private Sub ReportOrderSlip_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
         Me.Fields.Add("Date")
         ' The "/" in this format is the current culture's date separator, not always a slash.

@@ -1,6 +1,22 @@
 Partial Public Class ReportShipmentSlip
     Inherits GrapeCity.ActiveReports.SectionReport
 
+    ' 摘要: the hidden HeadTotalMemo of the slip's group header, carried into the page footer.
+    Private TotalMemoValue As String
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub GroupHeader3_BeforePrint(sender As Object, e As EventArgs) Handles GroupHeader3.BeforePrint
+        TotalMemoValue = HeadTotalMemo.Text
+    End Sub
+
+    Private Sub PageFooter_BeforePrint(sender As Object, e As EventArgs) Handles PageFooter.BeforePrint
+        TotalMemo.Text = TotalMemoValue
+    End Sub
+
     ''' <summary>
     ''' デザイナで設定された値の初期化を行います。
     ''' </summary>

@@ -1,5 +1,8 @@
 Imports clsQFLA
 
+' The reports draw with GDI+, which is not to be shared between threads under Mono.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>The master data file and small slips that the tests build their rows from.</summary>
 Public Module Samples
 

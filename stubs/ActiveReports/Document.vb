@@ -101,6 +101,11 @@ Namespace GrapeCity.ActiveReports.Document.Section
             Return Items.Where(Function(i) i.Control.Name = controlName).Select(Function(i) If(i.Text, String.Empty)).ToList()
         End Function
 
+        ''' <summary>Whether the visible check boxes of this name show checked on the page.</summary>
+        Public Function CheckedOf(controlName As String) As List(Of Boolean)
+            Return Items.Where(Function(i) i.Control.Name = controlName).Select(Function(i) i.Checked).ToList()
+        End Function
+
         ''' <summary>Draws the page on g, whose units are pixels at dpi pixels per inch.</summary>
         Public Sub Draw(g As Graphics, dpi As Single)
             g.SmoothingMode = SmoothingMode.AntiAlias

@@ -105,8 +105,9 @@ Namespace GrapeCity.ActiveReports
                     If g < footers.Count Then Place(footers(g), r - 1, False)
                 Next
                 open = breakAt
+                ' A group that starts on a new page takes the groups starting with it along.
+                If pageHasContent AndAlso headers.Skip(breakAt).Any(Function(h) h.NewPage = NewPage.Before) Then StartPage(r, breakAt)
                 For g As Integer = breakAt To headers.Count - 1
-                    If headers(g).NewPage = NewPage.Before AndAlso pageHasContent Then StartPage(r, g)
                     Place(headers(g), r, False)
                     open = g + 1
                 Next
@@ -128,12 +129,14 @@ Namespace GrapeCity.ActiveReports
         End Sub
 
         Private Sub Place(section As Section, row As Integer, repeated As Boolean)
-            If Not repeated AndAlso pageHasContent AndAlso y + section.Height > BodyBottom + Tolerance Then
+            ' A header that the next sections print over takes no room of its own.
+            Dim header = TryCast(section, GroupHeader)
+            Dim height = If(header IsNot Nothing AndAlso header.UnderlayNext, 0, section.Height)
+            If Not repeated AndAlso pageHasContent AndAlso y + height > BodyBottom + Tolerance Then
                 StartPage(row, OpenGroupsAt(section))
             End If
             placed.Add(New PlacedSection With {.Section = section, .Row = row, .Page = pageCount - 1, .Y = y})
-            Dim header = TryCast(section, GroupHeader)
-            If header Is Nothing OrElse Not header.UnderlayNext Then y += section.Height
+            y += height
             If Not repeated AndAlso section.Height > 0 Then pageHasContent = True
         End Sub
 
@@ -198,7 +201,9 @@ Namespace GrapeCity.ActiveReports
             item.Section.OnFormat()
             item.Section.OnBeforePrint()
             If Not item.Section.Visible Then Return
-            For Each control In item.Section.Controls.Where(Function(c) c.Visible)
+            ' What reaches below the page body is cut off (the page footer lies there).
+            Dim bottom = If(item.Section Is pageFooter, pageHeight, BodyBottom + Tolerance)
+            For Each control In item.Section.Controls.Where(Function(c) c.Visible AndAlso item.Y + c.Top + c.Height <= bottom)
                 page.Items.Add(New PageItem With {
                     .Control = control, .X = report.PageSettings.Margins.Left + control.Left, .Y = item.Y + control.Top,
                     .Text = If(TypeOf control Is Picture OrElse TypeOf control Is Line, Nothing, control.Text),
