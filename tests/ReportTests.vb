@@ -66,6 +66,19 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub DeliverySlipFromASaleShowsItsSenderLabelAndBothMemos()
+        Dim report As New ReportDeliverySlip()
+        report.DataSource = New DeliverySlip(Sale(SaleLine("シャツ", 3, 1200)), CommDB).Data
+        report.Run()
+        Dim page = report.Document.Pages.Single()
+
+        Assert.Equal({"(G)"}, page.TextOf("TextBox23"))
+        Assert.Equal({"現金"}, page.TextOf("TextBox8"))
+        Assert.Equal({"検品済" & Environment.NewLine & "至急"}, page.TextOf("TotalMemo"))
+        Assert.Equal({"3,960"}, page.TextOf("TotalAmount"))
+    End Sub
+
+    <Fact>
     Public Sub UnificationSlipPrintsEachSlipOnItsPageWithItsOwnTotals()
         Dim second = SaleLine("靴下", 2, 300)
         second.intDENP = 5002

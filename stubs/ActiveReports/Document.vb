@@ -47,11 +47,14 @@ Namespace GrapeCity.ActiveReports.Document
             End If
         End Sub
 
+        ''' <summary>The page is drawn on a bitmap, which the printer's Graphics places on the sheet.</summary>
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
             If nextPage <= lastPage Then
-                e.Graphics.PageUnit = GraphicsUnit.Pixel
-                document.Pages(nextPage).Draw(e.Graphics, e.Graphics.DpiX)
+                Using bitmap = document.Pages(nextPage).ToBitmap(200)
+                    e.Graphics.PageUnit = GraphicsUnit.Inch
+                    e.Graphics.DrawImage(bitmap, New RectangleF(0, 0, document.Pages(nextPage).Width, document.Pages(nextPage).Height))
+                End Using
             End If
             nextPage += 1
             e.HasMorePages = nextPage <= lastPage
@@ -104,6 +107,18 @@ Namespace GrapeCity.ActiveReports.Document.Section
         ''' <summary>Whether the visible check boxes of this name show checked on the page.</summary>
         Public Function CheckedOf(controlName As String) As List(Of Boolean)
             Return Items.Where(Function(i) i.Control.Name = controlName).Select(Function(i) i.Checked).ToList()
+        End Function
+
+        ''' <summary>The page drawn on a white bitmap of dpi pixels per inch.</summary>
+        Public Function ToBitmap(dpi As Integer) As Bitmap
+            Dim bitmap As New Bitmap(CInt(Width * dpi), CInt(Height * dpi))
+            bitmap.SetResolution(dpi, dpi)
+            Using g = Graphics.FromImage(bitmap)
+                g.Clear(Color.White)
+                g.PageUnit = GraphicsUnit.Pixel
+                Draw(g, dpi)
+            End Using
+            Return bitmap
         End Function
 
         ''' <summary>Draws the page on g, whose units are pixels at dpi pixels per inch.</summary>

@@ -12,13 +12,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
         Public Sub Export(document As Global.GrapeCity.ActiveReports.Document.SectionDocument, filePath As String)
             Using pdf As New PdfDocument()
                 For Each page In document.Pages
-                    Using bitmap As New Bitmap(CInt(page.Width * Dpi), CInt(page.Height * Dpi))
-                        bitmap.SetResolution(Dpi, Dpi)
-                        Using g = Graphics.FromImage(bitmap)
-                            g.Clear(Color.White)
-                            g.PageUnit = GraphicsUnit.Pixel
-                            page.Draw(g, Dpi)
-                        End Using
+                    Using bitmap = page.ToBitmap(Dpi)
                         Using png As New System.IO.MemoryStream()
                             bitmap.Save(png, System.Drawing.Imaging.ImageFormat.Png)
                             png.Position = 0

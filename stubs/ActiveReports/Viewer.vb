@@ -36,12 +36,7 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
                 pagePanel.Controls.Clear()
                 If value Is Nothing Then Return
                 For Each page In value.Pages
-                    Dim bitmap As New Bitmap(CInt(page.Width * Dpi), CInt(page.Height * Dpi))
-                    Using g = Graphics.FromImage(bitmap)
-                        g.Clear(Color.White)
-                        g.PageUnit = GraphicsUnit.Pixel
-                        page.Draw(g, Dpi)
-                    End Using
+                    Dim bitmap = page.ToBitmap(Dpi)
                     pagePanel.Controls.Add(New PictureBox With {.Image = bitmap, .Size = bitmap.Size, .Margin = New Padding(10)})
                 Next
             End Set
