@@ -29,8 +29,17 @@ Public Class PrintTests
         Return asked
     End Function
 
-    Private Shared Function PrintedFiles() As Integer
+    Friend Shared Function PrintedFiles() As Integer
         Return If(IO.Directory.Exists(Output), IO.Directory.GetFiles(Output, "*.pdf").Length, 0)
+    End Function
+
+    ''' <summary>Waits up to 30 seconds for CUPS-PDF to have written that many files.</summary>
+    Friend Shared Function WaitForPrintedFiles(count As Integer) As Boolean
+        For waited As Integer = 0 To 30000 Step 500
+            If PrintedFiles() >= count Then Return PrintedFiles() = count
+            Threading.Thread.Sleep(500)
+        Next
+        Return False
     End Function
 
     <Fact>
@@ -39,13 +48,7 @@ Public Class PrintTests
         Dim before = PrintedFiles()
 
         Assert.False(PrintAsked("PDF"))
-
-        Dim waited = 0
-        While PrintedFiles() = before AndAlso waited < 30000
-            Threading.Thread.Sleep(500)
-            waited += 500
-        End While
-        Assert.Equal(before + 1, PrintedFiles())
+        Assert.True(WaitForPrintedFiles(before + 1))
     End Sub
 
     <Theory>
