@@ -51,9 +51,10 @@ Namespace GrapeCity.ActiveReports.Document
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
             If nextPage <= lastPage Then
-                Using bitmap = document.Pages(nextPage).ToBitmap(200)
+                Dim page = document.Pages(nextPage)
+                Using bitmap = page.ToBitmap(200)
                     e.Graphics.PageUnit = GraphicsUnit.Inch
-                    e.Graphics.DrawImage(bitmap, New RectangleF(0, 0, document.Pages(nextPage).Width, document.Pages(nextPage).Height))
+                    e.Graphics.DrawImage(bitmap, New RectangleF(0, 0, page.Width, page.Height))
                 End Using
             End If
             nextPage += 1
@@ -233,9 +234,8 @@ Namespace GrapeCity.ActiveReports.Document.Section
 
         ''' <summary>The style's font family where it is installed, else a Japanese gothic font.</summary>
         Private Shared Function FontFamilyFor(style As Dictionary(Of String, String)) As FontFamily
-            Dim installed = InstalledFamilies
             For Each name In {If(style.ContainsKey("font-family"), style("font-family"), ""), "IPAGothic", "IPAPGothic"}
-                Dim family = installed.FirstOrDefault(Function(f) f.Name = name)
+                Dim family = InstalledFamilies.FirstOrDefault(Function(f) f.Name = name)
                 If family IsNot Nothing Then Return family
             Next
             Return FontFamily.GenericSansSerif

@@ -188,8 +188,8 @@ Namespace GrapeCity.ActiveReports
                 Dim info = TryCast(control, ReportInfo)
                 Dim box = TryCast(control, TextBox)
                 If info IsNot Nothing Then
-                    Dim pages = PageRange(info.SummaryGroup, item)
-                    info.Text = If(info.FormatString, "{PageNumber}").Replace("{PageNumber}", (item.Page - pages.Item1 + 1).ToString()).Replace("{PageCount}", (pages.Item2 - pages.Item1 + 1).ToString())
+                    Dim pages = PageNumbers(info.SummaryGroup, item)
+                    info.Text = If(info.FormatString, "{PageNumber}").Replace("{PageNumber}", pages.Number.ToString()).Replace("{PageCount}", pages.Count.ToString())
                 ElseIf box IsNot Nothing AndAlso box.SummaryType <> SummaryType.None Then
                     box.Value = Summary(box, item)
                     box.Text = FormatValue(box.Value, box.OutputFormat)
@@ -216,13 +216,16 @@ Namespace GrapeCity.ActiveReports
             Next
         End Sub
 
-        ''' <summary>First and last page of the summary group's instance that the item belongs to, or of the report.</summary>
-        Private Function PageRange(groupName As String, item As PlacedSection) As Tuple(Of Integer, Integer)
+        ''' <summary>
+        ''' The item's page number and the page count within the summary group's instance that the
+        ''' item belongs to, or within the report.
+        ''' </summary>
+        Private Function PageNumbers(groupName As String, item As PlacedSection) As (Number As Integer, Count As Integer)
             Dim g = headers.FindIndex(Function(h) h.Name = groupName)
-            If g < 0 OrElse item.Row < 0 Then Return Tuple.Create(0, pageCount - 1)
+            If g < 0 OrElse item.Row < 0 Then Return (item.Page + 1, pageCount)
             Dim instance = groupOf(g)(item.Row)
             Dim pagesOfGroup = placed.Where(Function(i) i.Row >= 0 AndAlso groupOf(g)(i.Row) = instance).Select(Function(i) i.Page).ToList()
-            Return Tuple.Create(pagesOfGroup.Min(), pagesOfGroup.Max())
+            Return (item.Page - pagesOfGroup.Min() + 1, pagesOfGroup.Max() - pagesOfGroup.Min() + 1)
         End Function
 
         ''' <summary>
@@ -231,8 +234,8 @@ Namespace GrapeCity.ActiveReports
         ''' </summary>
         Private Function Summary(box As TextBox, item As PlacedSection) As Object
             If box.SummaryType = SummaryType.PageCount Then
-                Dim pages = PageRange(box.SummaryGroup, item)
-                Return If(box.SummaryRunning = SummaryRunning.Group, item.Page - pages.Item1 + 1, pages.Item2 - pages.Item1 + 1)
+                Dim pages = PageNumbers(box.SummaryGroup, item)
+                Return If(box.SummaryRunning = SummaryRunning.Group, pages.Number, pages.Count)
             End If
             Dim g = headers.FindIndex(Function(h) h.Name = box.SummaryGroup)
             Dim counted = Enumerable.Range(0, rows.Count).Where(
