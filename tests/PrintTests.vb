@@ -49,6 +49,21 @@ Public Class PrintTests
 
         Assert.False(PrintAsked("PDF"))
         Assert.True(WaitForPrintedFiles(before + 1))
+        ' The landscape slip comes on a landscape sheet; CUPS-PDF may still be writing the file.
+        Dim newest = New IO.DirectoryInfo(Output).GetFiles("*.pdf").OrderBy(Function(f) f.LastWriteTimeUtc).Last().FullName
+        Dim width, height As Double
+        For waited As Integer = 0 To 30000 Step 500
+            Try
+                Using pdf = PdfSharp.Pdf.IO.PdfReader.Open(newest, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+                    width = pdf.Pages(0).Width.Point
+                    height = pdf.Pages(0).Height.Point
+                End Using
+                Exit For
+            Catch ex As Exception
+                Threading.Thread.Sleep(500)
+            End Try
+        Next
+        Assert.True(width > height)
     End Sub
 
     <Theory>

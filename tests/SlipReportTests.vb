@@ -50,6 +50,7 @@ Public Class SlipReportTests
         Assert.Equal({True}, pages(1).CheckedOf("CheckBox2"))
         Assert.Equal({"06-7777-8888"}, pages(1).TextOf("TenpoTel"))
         Assert.Equal({"06-7777-8889"}, pages(1).TextOf("TenpoFax"))
+        Assert.Equal({"大阪府大阪市北区" & Environment.NewLine & "8-9"}, pages(1).TextOf("TextBox24"))
     End Sub
 
     <Fact>

@@ -39,6 +39,9 @@ Namespace GrapeCity.ActiveReports.Document
 
         Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
             MyBase.OnBeginPrint(e)
+            ' The sheet takes the first page's size, set here before the job starts. (Under Mono,
+            ' DefaultPageSettings.Landscape would have CUPS turn the drawing too, and cut it.)
+            If document.Pages.Count > 0 Then DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(document.Pages(0).Width * 100), CInt(document.Pages(0).Height * 100))
             nextPage = 0
             lastPage = document.Pages.Count - 1
             If PrinterSettings.PrintRange = PrintRange.SomePages Then

@@ -44,11 +44,19 @@ Namespace GrapeCity.ActiveReports
             pageFooter = report.Sections.OfType(Of PageFooter)().FirstOrDefault()
             detail = report.Sections.OfType(Of Detail)().FirstOrDefault()
             Dim settings = report.PageSettings
-            pageWidth = settings.PaperWidth
-            pageHeight = settings.PaperHeight
+            ' The paper kinds the reports name have their own size (mm); others use PaperWidth/PaperHeight.
+            Select Case settings.PaperKind
+                Case Drawing.Printing.PaperKind.A5
+                    pageWidth = 148 / 25.4F : pageHeight = 210 / 25.4F
+                Case Drawing.Printing.PaperKind.B5
+                    pageWidth = 182 / 25.4F : pageHeight = 257 / 25.4F
+                Case Else
+                    pageWidth = settings.PaperWidth : pageHeight = settings.PaperHeight
+            End Select
             If settings.Orientation = PageOrientation.Landscape AndAlso pageWidth < pageHeight Then
-                pageWidth = settings.PaperHeight
-                pageHeight = settings.PaperWidth
+                Dim width = pageWidth
+                pageWidth = pageHeight
+                pageHeight = width
             End If
         End Sub
 

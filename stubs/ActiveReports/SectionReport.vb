@@ -44,7 +44,7 @@ Namespace GrapeCity.ActiveReports
         Public Property Right As Single = 1
     End Class
 
-    ''' <summary>Paper size in inches, as portrait; Landscape turns it.</summary>
+    ''' <summary>PaperWidth/PaperHeight: paper size in inches, as portrait, for kinds other than A5 and B5; Landscape turns it.</summary>
     Public Class PageSettings
         Public ReadOnly Property Margins As New Margins()
         Public Property Orientation As Document.Section.PageOrientation
