@@ -10,10 +10,16 @@ Public Class PrintTests
 
     Private Shared ReadOnly Output As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
-    ''' <summary>Runs Print(printerName) and tells whether a dialog asked; dialogs are cancelled.</summary>
+    ''' <summary>
+    ''' Runs Print(printerName) on a delivery slip (A5) with an order slip (B5) and tells whether a
+    ''' dialog asked; dialogs are cancelled.
+    ''' </summary>
     Private Shared Function PrintAsked(printerName As String) As Boolean
-        Dim report As New ReportDeliverySlip()
-        report.DataSource = New DeliverySlip(Order(1001, Goods(1, 1, "品", 1)), CommDB).Data
+        Dim line = Goods(1, 1, "品", 1)
+        line.intHDATE = 20240318 : line.intHKUBN = 1 : line.intSIIRE = 300 : line.intHADENP = 123
+        Dim delivery As New ReportDeliverySlip(), ordered As New ReportOrderSlip()
+        delivery.DataSource = New DeliverySlip(Order(1001, line), CommDB).Data
+        ordered.DataSource = New OrderSlip(Order(1001, line), CommDB).Data
         Dim asked As Boolean
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick,
@@ -24,7 +30,7 @@ Public Class PrintTests
                     Next
                 End Sub
             closer.Start()
-            Call New RptPrint(report).Print(printerName)
+            Call New RptPrint(New GrapeCity.ActiveReports.SectionReport() {delivery, ordered}).Print(printerName)
         End Using
         Return asked
     End Function
@@ -48,23 +54,27 @@ Public Class PrintTests
         Dim before = PrintedFiles()
 
         Assert.False(PrintAsked("PDF"))
-        Assert.True(WaitForPrintedFiles(before + 1))
-        ' The landscape slip comes on a landscape sheet; CUPS-PDF may still be writing the file.
-        Dim newest = New IO.DirectoryInfo(Output).GetFiles("*.pdf").OrderBy(Function(f) f.LastWriteTimeUtc).Last().FullName
-        Dim width, height As Double
+        Assert.True(WaitForPrintedFiles(before + 2))
+        ' Each slip comes on a landscape sheet of its own size, one print job each: the delivery slip
+        ' on A5, the order slip on the wider B5.
+        Dim sizes = New IO.DirectoryInfo(Output).GetFiles("*.pdf").OrderByDescending(Function(f) f.LastWriteTimeUtc).Take(2).Select(AddressOf SheetSize).ToList()
+        Assert.Contains((595, 419), sizes)
+        Assert.Contains(sizes, Function(size) size.Width > 595 AndAlso size.Width > size.Height)
+    End Sub
+
+    ''' <summary>The first sheet's size in points, rounded; CUPS-PDF may still be writing the file.</summary>
+    Private Shared Function SheetSize(file As IO.FileInfo) As (Width As Integer, Height As Integer)
         For waited As Integer = 0 To 30000 Step 500
             Try
-                Using pdf = PdfSharp.Pdf.IO.PdfReader.Open(newest, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
-                    width = pdf.Pages(0).Width.Point
-                    height = pdf.Pages(0).Height.Point
+                Using pdf = PdfSharp.Pdf.IO.PdfReader.Open(file.FullName, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+                    Return (CInt(pdf.Pages(0).Width.Point), CInt(pdf.Pages(0).Height.Point))
                 End Using
-                Exit For
             Catch ex As Exception
                 Threading.Thread.Sleep(500)
             End Try
         Next
-        Assert.True(width > height)
-    End Sub
+        Return (0, 0)
+    End Function
 
     <Theory>
     <InlineData("NON")>

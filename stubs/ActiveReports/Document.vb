@@ -37,31 +37,41 @@ Namespace GrapeCity.ActiveReports.Document
             End Set
         End Property
 
-        Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
-            MyBase.OnBeginPrint(e)
-            ' The sheet takes the first page's size, set here before the job starts. (Under Mono,
-            ' DefaultPageSettings.Landscape would have CUPS turn the drawing too, and cut it.)
-            If document.Pages.Count > 0 Then DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(document.Pages(0).Width * 100), CInt(document.Pages(0).Height * 100))
+        ''' <summary>
+        ''' Prints the pages (the range the print settings choose) as one print job for each run of
+        ''' pages of one size, on sheets of that size: under Mono a print job has a single sheet size.
+        ''' </summary>
+        Public Shadows Sub Print()
             nextPage = 0
             lastPage = document.Pages.Count - 1
             If PrinterSettings.PrintRange = PrintRange.SomePages Then
                 nextPage = Math.Max(PrinterSettings.FromPage - 1, 0)
                 lastPage = Math.Min(PrinterSettings.ToPage - 1, lastPage)
             End If
+            While nextPage <= lastPage
+                MyBase.Print()
+            End While
+        End Sub
+
+        Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
+            MyBase.OnBeginPrint(e)
+            ' The sheet takes the size of the job's first page, set here before the job starts. (Under
+            ' Mono, DefaultPageSettings.Landscape would have CUPS turn the drawing too, and cut it.)
+            Dim first = document.Pages(nextPage)
+            DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(first.Width * 100), CInt(first.Height * 100))
         End Sub
 
         ''' <summary>The page is drawn on a bitmap, which the printer's Graphics places on the sheet.</summary>
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
-            If nextPage <= lastPage Then
-                Dim page = document.Pages(nextPage)
-                Using bitmap = page.ToBitmap(200)
-                    e.Graphics.PageUnit = GraphicsUnit.Inch
-                    e.Graphics.DrawImage(bitmap, New RectangleF(0, 0, page.Width, page.Height))
-                End Using
-            End If
+            Dim page = document.Pages(nextPage)
+            Using bitmap = page.ToBitmap(200)
+                e.Graphics.PageUnit = GraphicsUnit.Inch
+                e.Graphics.DrawImage(bitmap, New RectangleF(0, 0, page.Width, page.Height))
+            End Using
             nextPage += 1
-            e.HasMorePages = nextPage <= lastPage
+            ' A page of another size starts the next job.
+            e.HasMorePages = nextPage <= lastPage AndAlso document.Pages(nextPage).Width = page.Width AndAlso document.Pages(nextPage).Height = page.Height
         End Sub
     End Class
 
