@@ -15,8 +15,7 @@ Public Class PrintTests
     ''' dialog asked; dialogs are cancelled.
     ''' </summary>
     Private Shared Function PrintAsked(printerName As String) As Boolean
-        Dim line = Goods(1, 1, "品", 1)
-        line.intHDATE = 20240318 : line.intHKUBN = 1 : line.intSIIRE = 300 : line.intHADENP = 123
+        Dim line = SlipReportTests.Ordered(1, 300, 123)
         Dim delivery As New ReportDeliverySlip(), ordered As New ReportOrderSlip()
         delivery.DataSource = New DeliverySlip(Order(1001, line), CommDB).Data
         ordered.DataSource = New OrderSlip(Order(1001, line), CommDB).Data

@@ -4,7 +4,7 @@ Imports SolvaRo
 ''' <summary>The order, direct-delivery and shipment slip reports over their builders' rows.</summary>
 Public Class SlipReportTests
 
-    Private Shared Function Ordered(gyo As Integer, siire As Integer, hadenp As Integer) As JucyuDetail
+    Friend Shared Function Ordered(gyo As Integer, siire As Integer, hadenp As Integer) As JucyuDetail
         Dim line = Goods(7, gyo, "品" & gyo, gyo)
         line.intHDATE = 20240318 : line.intHKUBN = 1 : line.intSIIRE = siire : line.intHADENP = hadenp
         Return line
