@@ -38,12 +38,13 @@ Public Class OrderSlip
         Dim sd = New SiireDao(commDB)
         Dim sn = New SnameDao(commDB)
 
-        ' Only lines with an order date, ordered flag 1 and a non-zero quantity become rows.
+        ' Only goods and miscellaneous lines with an order date, ordered flag 1 and a non-zero quantity
+        ' become rows.
         ' Sorting by date, store, supplier, order slip and line keeps each order slip's rows
         ' together.
         _data = denp.Details _
             .Where(Function(d) d.intHDATE > 0 AndAlso d.intHKUBN = 1) _
-            .Where(Function(d) d.MeisaiKubn = MeisaiKubn.商品 AndAlso d.decKOSU <> 0) _
+            .Where(Function(d) (d.MeisaiKubn = MeisaiKubn.商品 OrElse d.MeisaiKubn = MeisaiKubn.雑) AndAlso d.decKOSU <> 0) _
             .OrderBy(Function(d) d.intHDATE) _
             .ThenBy(Function(d) d.intTENPO) _
             .ThenBy(Function(d) d.intSIIRE) _

@@ -86,10 +86,10 @@ Partial Public Class ReportDeliverySlip
 
     Private Sub GroupHeader4_Format(ByVal sender As Object, ByVal e As EventArgs) Handles GroupHeader4.Format
         '客名が入っていなければ様をつけない
-        If String.IsNullOrWhiteSpace(CType(KyakuName2.Value, String)) Then
+        If String.IsNullOrWhiteSpace(Convert.ToString(KyakuName2.Value)) Then
             ' Only one of the two name fields gets the honorific: KyakuName2 when it has text,
             ' otherwise KyakuName.
-            KyakuName.Text = CType(KyakuName.Value, String) & " 様"
+            KyakuName.Text = Convert.ToString(KyakuName.Value) & " 様"
         Else
             KyakuName2.Text = CType(KyakuName2.Value, String) & " 様"
         End If
@@ -100,9 +100,11 @@ Partial Public Class ReportDeliverySlip
 
         ' If Tenpo does not parse, TenpoCD stays 0 and the file looked up is
         ' ReportDeliverySlip_0.bmp. For example, Tenpo "12" gives ReportDeliverySlip_12.bmp.
-        Integer.TryParse(CType(Tenpo.Value, String), TenpoCD)
+        Integer.TryParse(Convert.ToString(Tenpo.Value), TenpoCD)
         strPictureFilePath = String.Format("ReportDeliverySlip_{0}.bmp", TenpoCD)
 
+        ' The previous group's logo is released, so its file does not stay open.
+        If Picture1.Image IsNot Nothing Then Picture1.Image.Dispose()
         ' The path is relative, so it resolves against the process's current directory, not the
         ' report's location.
         If File.Exists(strPictureFilePath) Then

@@ -91,7 +91,7 @@ Partial Public Class ReportDirectOrderSlip
 
     Private Sub GroupHeader4_Format(sender As Object, e As EventArgs) Handles GroupHeader4.Format
 
-        If (String.IsNullOrWhiteSpace(CStr(NohinKyakuName.Value))) = False Then
+        If (String.IsNullOrWhiteSpace(Convert.ToString(NohinKyakuName.Value))) = False Then
             ' The text is built from Value, not Text, so formatting again gives "山田 様" rather than
             ' "山田 様 様". A blank or Nothing value stays empty with no honorific.
             NohinKyakuName.Text = CStr(NohinKyakuName.Value) & " 様"
@@ -107,7 +107,7 @@ Partial Public Class ReportDirectOrderSlip
     Private Sub GroupHeader5_Format(sender As Object, e As EventArgs) Handles GroupHeader5.Format
 
         ' 依頼主がある場合であって
-        If (String.IsNullOrWhiteSpace(CStr(IraiKyakuName.Value))) = False Then
+        If (String.IsNullOrWhiteSpace(Convert.ToString(IraiKyakuName.Value))) = False Then
             ' 依頼主様を入力
             IraiKyakuName.Text = CStr(IraiKyakuName.Value) & " 様"
             'タイトルは「承り書」とし 文言は「ご依頼いただきました、以下内容で承りました。」

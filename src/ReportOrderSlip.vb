@@ -39,7 +39,7 @@ Partial Public Class ReportOrderSlip
 
     Private Sub Detail_Format(sender As Object, e As EventArgs) Handles Detail.Format
         ' Blank names are left unchanged, so the honorific never prints on its own.
-        If Not String.IsNullOrWhiteSpace(CStr(Me.KyakuName.Value)) Then
+        If Not String.IsNullOrWhiteSpace(Convert.ToString(Me.KyakuName.Value)) Then
             Me.KyakuName.Text = CStr(Me.KyakuName.Value) & " 様"
         End If
     End Sub
@@ -48,11 +48,13 @@ Partial Public Class ReportOrderSlip
         Dim tenpoCode As Integer
         ' A non-numeric or empty store value leaves tenpoCode at 0, so the lookup falls back to
         ' ReportOrderSlip_0.bmp.
-        Integer.TryParse(CStr(Me.Tenpo.Value), tenpoCode)
+        Integer.TryParse(Convert.ToString(Me.Tenpo.Value), tenpoCode)
         Dim strPicture As String
         ' Leading zeros are lost: store "007" looks for ReportOrderSlip_7.bmp.
         strPicture = String.Format("ReportOrderSlip_{0}.bmp", tenpoCode)
 
+        ' The previous group's image is released, so its file does not stay open.
+        If Me.Picture2.Image IsNot Nothing Then Me.Picture2.Image.Dispose()
         If System.IO.File.Exists(strPicture) Then
             Me.Picture2.Image = Image.FromFile(strPicture)
         Else

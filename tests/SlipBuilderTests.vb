@@ -51,10 +51,12 @@ Public Class SlipBuilderTests
         early.intHDATE = 20240318 : early.intHKUBN = 1 : early.intSIIRE = 300 : early.intHADENP = 123
         early.intNODATE = 20241231 : early.intTTIME = 2
         Dim notOrdered = Goods(7, 3, "未発注", 1)
+        Dim misc = Comment(7, 4, "梱包手数料")
+        misc.intHDATE = 20240320 : misc.intHKUBN = 1 : misc.intSIIRE = 400 : misc.intHADENP = 9 : misc.decKOSU = 1
 
-        Dim rows = New OrderSlip(Order(1001, late, early, notOrdered), CommDB).Data
+        Dim rows = New OrderSlip(Order(1001, late, early, notOrdered, misc), CommDB).Data
 
-        Assert.Equal({"先", "後"}, rows.Select(Function(r) r.SyohnNm))
+        Assert.Equal({"先", "後", "梱包手数料"}, rows.Select(Function(r) r.SyohnNm))
         Dim first = rows(0)
         Assert.Equal("H-00000123", first.PlaceDenp)
         Assert.Equal("東洋物産", first.SiireName)

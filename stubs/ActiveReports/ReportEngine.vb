@@ -219,7 +219,7 @@ Namespace GrapeCity.ActiveReports
                     .Border = New Border With {.TopStyle = control.Border.TopStyle, .BottomStyle = control.Border.BottomStyle,
                                                .LeftStyle = control.Border.LeftStyle, .RightStyle = control.Border.RightStyle},
                     .Padding = control.Padding,
-                    .Image = If(TypeOf control Is Picture, DirectCast(control, Picture).Image, Nothing),
+                    .Image = If(TypeOf control Is Picture AndAlso DirectCast(control, Picture).Image IsNot Nothing, New Bitmap(DirectCast(control, Picture).Image), Nothing),
                     .Checked = TypeOf control Is CheckBox AndAlso DirectCast(control, CheckBox).Checked})
             Next
         End Sub
