@@ -170,8 +170,8 @@ Partial Public Class ReportDeliverySlip
 
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As EventArgs) Handles Detail.Format
         ' Integer.Parse throws when MeisaiKubn is empty or not numeric, so every detail row needs
-        ' a numeric code. A code of 9 hides the row's quantity and amount columns.
-        Dim visible As Boolean = (Not Integer.Parse(MeisaiKubn.Value.ToString) = 9)
+        ' a numeric code. A comment line hides the row's quantity and amount columns.
+        Dim visible As Boolean = (Not Integer.Parse(MeisaiKubn.Value.ToString) = clsQFLA.MeisaiKubn.Denpcmt)
         TextBox10.Visible = visible
         TextBox12.Visible = visible
         TextBox13.Visible = visible

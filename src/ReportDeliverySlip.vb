@@ -1,6 +1,3 @@
-Imports GrapeCity.ActiveReports.Document.Section
-Imports GrapeCity.ActiveReports.PageReportModel
-
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class ReportDeliverySlip
     Inherits GrapeCity.ActiveReports.SectionReport
