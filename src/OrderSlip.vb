@@ -35,8 +35,8 @@ Public Class OrderSlip
         Dim kmf = (New KmfDao(commDB)).FindByCcd(denp.Kyaku)
         Dim tanto = (New TantoDao(commDB)).Find(denp.Tanto)
 
-        Dim sd = New SiireDao(commDB)
-        Dim sn = New SnameDao(commDB)
+        Dim siireDao = New SiireDao(commDB)
+        Dim snameDao = New SnameDao(commDB)
 
         ' Only goods and miscellaneous lines with an order date, ordered flag 1 and a non-zero quantity
         ' become rows.
@@ -51,53 +51,53 @@ Public Class OrderSlip
             .ThenBy(Function(d) d.intHADENP) _
             .ThenBy(Function(d) d.intHAGYO) _
             .Select(Function(d)
-                        Dim sw As OrderSlipDetail = New OrderSlipDetail
-                        sw.SDate = d.intHDATE
-                        sw.Tenpo = d.intTENPO
-                        sw.Siire = d.intSIIRE
+                        Dim detail As OrderSlipDetail = New OrderSlipDetail
+                        detail.SDate = d.intHDATE
+                        detail.Tenpo = d.intTENPO
+                        detail.Siire = d.intSIIRE
                         ' The number is padded to eight digits, so 123 becomes "H-00000123".
-                        sw.PlaceDenp = "H-" + d.intHADENP.ToString("00000000")
+                        detail.PlaceDenp = "H-" + d.intHADENP.ToString("00000000")
                         ' The supplier is looked up for each row. When no supplier is found, the
                         ' name is left blank.
-                        Dim siire = sd.Find(d.intSIIRE)
-                        sw.SiireName = If(siire.HasValue, siire.Value.mstrNM, String.Empty)
-                        sw.EraName = String.Empty
+                        Dim siire = siireDao.Find(d.intSIIRE)
+                        detail.SiireName = If(siire.HasValue, siire.Value.mstrNM, String.Empty)
+                        detail.EraName = String.Empty
 
                         ' The yyyymmdd integer becomes text such as "2024/03/15" and is then
                         ' converted to Date under the current culture. A value that is not a valid
                         ' date throws here, and the whole slip fails.
                         Dim sdate As Date = d.intHDATE.ToString("0000/00/00")
-                        sw.YY = sdate.Year
-                        sw.MM = sdate.Month
-                        sw.DD = sdate.Day
+                        detail.YY = sdate.Year
+                        detail.MM = sdate.Month
+                        detail.DD = sdate.Day
 
-                        sw.TantoName = If(tanto.HasValue, tanto.Value.mstrNM, String.Empty)
-                        sw.Hinban = d.strHINBAN
-                        sw.SyohnNm = d.strSNM
+                        detail.TantoName = If(tanto.HasValue, tanto.Value.mstrNM, String.Empty)
+                        detail.Hinban = d.strHINBAN
+                        detail.SyohnNm = d.strSNM
                         If d.MeisaiKubn = MeisaiKubn.雑 Then
                             '雑区分ではメモ1を品名とする
-                            sw.SyohnNm = d.strMEMO1
+                            detail.SyohnNm = d.strMEMO1
                         End If
-                        sw.Color = d.strCOLONAME
-                        sw.Teika = d.decTEIKA
-                        sw.Kosu = d.decKOSU
+                        detail.Color = d.strCOLONAME
+                        detail.Teika = d.decTEIKA
+                        detail.Kosu = d.decKOSU
 
                         If d.intNODATE > 0 Then
                             ' Mod 10000 keeps only month and day, so 20241231 becomes 1231 and is
                             ' shown as "12/31". With no delivery date, NokiMMDD and NokiSitei stay
                             ' Nothing.
-                            sw.NokiMMDD = (d.intNODATE Mod 10000).ToString("00/00")
+                            detail.NokiMMDD = (d.intNODATE Mod 10000).ToString("00/00")
                             If d.intTTIME > 0 Then
-                                Dim sname = sn.Find(359, d.intTTIME)
-                                sw.NokiSitei = If(sname.HasValue, sname.Value.mstrNM, String.Empty)
+                                Dim sname = snameDao.Find(359, d.intTTIME)
+                                detail.NokiSitei = If(sname.HasValue, sname.Value.mstrNM, String.Empty)
                             Else
-                                sw.NokiSitei = "指定"
+                                detail.NokiSitei = "指定"
                             End If
                         End If
 
-                        sw.ReceiveDenpGyo = String.Format("J-{0:00000000}-{1:00000}", d.lngDENP, d.intGYO)
-                        sw.KyakuName = If(kmf.HasValue, kmf.Value.mstrNM, String.Empty)
-                        Return sw
+                        detail.ReceiveDenpGyo = String.Format("J-{0:00000000}-{1:00000}", d.lngDENP, d.intGYO)
+                        detail.KyakuName = If(kmf.HasValue, kmf.Value.mstrNM, String.Empty)
+                        Return detail
                     End Function) _
             .ToList
     End Sub
